@@ -1,0 +1,4 @@
+Partial Class RMelvoTor
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

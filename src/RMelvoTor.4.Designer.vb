@@ -1,0 +1,4 @@
+Partial Public Class RMelvoTor
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
