@@ -43,10 +43,13 @@ Namespace Global.Fennoren.Web.Help
                 "ParamKey", key, "StoreCode", storeCode))
         End Function
 
-        ''' <summary>The store's value of the option with these numbers, or Nothing where it is unset.</summary>
-        Public Shared Function GetOptionValue(ByVal moduleID As Integer, ByVal optionID As Integer, ByVal storeCode As Integer, ByVal con As DbConnection, ByVal transaction As DbTransaction) As String
-            Return CStr(QueryScalar(con, transaction, "SELECT OptionValue FROM StoreOptions WHERE ModuleID = @ModuleID AND OptionID = @OptionID AND StoreCode = @StoreCode",
-                "ModuleID", moduleID, "OptionID", optionID, "StoreCode", storeCode))
+        ''' <summary>
+        ''' The store's value of the option with these numbers, or Nothing where it is unset, which
+        ''' reads as False.
+        ''' </summary>
+        Public Shared Function GetOptionValue(ByVal moduleID As Integer, ByVal optionID As Integer, ByVal storeCode As Integer, ByVal con As DbConnection, ByVal transaction As DbTransaction) As Object
+            Return QueryScalar(con, transaction, "SELECT OptionValue FROM StoreOptions WHERE ModuleID = @ModuleID AND OptionID = @OptionID AND StoreCode = @StoreCode",
+                "ModuleID", moduleID, "OptionID", optionID, "StoreCode", storeCode)
         End Function
 
         ''' <summary>Fills result with the rows of the procedure; the table's keys name its parameters.</summary>
