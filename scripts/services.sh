@@ -67,9 +67,10 @@ CONF
     wait_for_port "$FASTCGI_PORT" && wait_for_port "$SITE_PORT"
 }
 
+# Runs under set -e from an EXIT trap: a child that is already gone must not cut the rest short.
 stop_services() {
-    [ ${#PIDS[@]} -gt 0 ] && kill "${PIDS[@]}" 2>/dev/null
-    [ -f "$RUN_DIR/db/postmaster.pid" ] && as_db_owner "$PG_BIN/pg_ctl" -D "$RUN_DIR/db" -m fast -w stop >/dev/null
-    wait 2>/dev/null
+    [ ${#PIDS[@]} -eq 0 ] || kill "${PIDS[@]}" 2>/dev/null || true
+    [ ! -f "$RUN_DIR/db/postmaster.pid" ] || as_db_owner "$PG_BIN/pg_ctl" -D "$RUN_DIR/db" -m fast -w stop >/dev/null || true
+    wait 2>/dev/null || true
     rm -rf "$RUN_DIR"
 }
