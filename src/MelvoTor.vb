@@ -613,7 +613,7 @@ Public Class MelvoTor : Implements ITOPrint
         Finally
             ' The report holds only DataSets and text, so the connection can be closed before the
             ' report renders.
-            If Con.State <> ConnectionState.Closed Then
+            If Con IsNot Nothing AndAlso Con.State <> ConnectionState.Closed Then
                 Con.Close()
             End If
         End Try
