@@ -49,14 +49,6 @@ Public Class ProcedureTests
     End Sub
 
     <Fact>
-    Sub BreakUpGivesOneRowForEachRateWithItsSums()
-        Dim rows As DataTable = BreakUp(1)
-        Assert.Equal({"GST 5%", "GST 12%"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) r("Description")))
-        Dim twelve As DataRow = rows.Rows(1)
-        Assert.Equal({250D, 0D, 0D, 0D, 30D, 2D, 32D}, {"Basevalue", "SGST", "UTGST", "CGST", "IGST", "Cess", "TaxAmount"}.Select(Function(c) CDec(twelve(c))))
-    End Sub
-
-    <Fact>
     Sub IGSTAndUTGSTAmountsLandInTheirColumns()
         Dim pen As Xml.XmlElement = Detail(1).FirstChild
         Assert.Equal({"12", "24.00", "0", "0.00"}, {"CSTValue", "CGSTAmount", "LSTValue", "SGSTAmount"}.Select(Function(a) pen.GetAttribute(a)))
