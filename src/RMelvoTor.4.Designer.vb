@@ -1,4 +1,0 @@
-Partial Public Class RMelvoTor
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
