@@ -150,7 +150,6 @@ Public Class MelvoTor : Implements ITOPrint
                 Throw New ApplicationException(strSIXML + " - ssp_TransferOutCopyHeaderXML4Print")
             End If
 
-            Dim sID As String
             Dim sIDNode As System.Xml.XmlNode = TransInXmlDoc.DocumentElement.SelectSingleNode("//TransferOutCopy/TransferOut")
             ' ToStscode holds the from-store code, so the footer message follows the sending
             ' store's option.
@@ -182,7 +181,6 @@ Public Class MelvoTor : Implements ITOPrint
                 toAddr.Append(ControlChars.NewLine)
             End If
 
-7:
             If frmStaddress2 <> "" Then
 
                 xrFromStore.Append(frmStaddress2)
@@ -392,18 +390,18 @@ Public Class MelvoTor : Implements ITOPrint
             If TaxType = 2 Then
                 xrTOCopy.cellIRate.DataBindings.Add("Text", dsProductDetail, "ProductDetail.CSTValue")
                 xrTOCopy.cellIAmt.DataBindings.Add("Text", dsProductDetail, "ProductDetail.CGSTAmount")
-                xrTOCopy.cellSvalue.DataBindings.Add("Text", dsProductDetail, CStr(0))
-                xrTOCopy.cellSAmt.DataBindings.Add("Text", dsProductDetail, CStr(0))
-                xrTOCopy.cellCvalue.DataBindings.Add("Text", dsProductDetail, CStr(0))
-                xrTOCopy.cellCAmt.DataBindings.Add("Text", dsProductDetail, CStr(0))
+                xrTOCopy.cellSvalue.DataBindings.Add("Text", dsProductDetail, "0")
+                xrTOCopy.cellSAmt.DataBindings.Add("Text", dsProductDetail, "0")
+                xrTOCopy.cellCvalue.DataBindings.Add("Text", dsProductDetail, "0")
+                xrTOCopy.cellCAmt.DataBindings.Add("Text", dsProductDetail, "0")
                 xrTOCopy.cellTotIGST.Text = Format(IGSTAmt, Precision)
             ElseIf TaxType = 1 Or TaxType = 3 Then
                 xrTOCopy.cellSvalue.DataBindings.Add("Text", dsProductDetail, "ProductDetail.LSTValue")
                 xrTOCopy.cellSAmt.DataBindings.Add("Text", dsProductDetail, "ProductDetail.SGSTAmount")
                 xrTOCopy.cellCvalue.DataBindings.Add("Text", dsProductDetail, "ProductDetail.CSTValue")
                 xrTOCopy.cellCAmt.DataBindings.Add("Text", dsProductDetail, "ProductDetail.CGSTAmount")
-                xrTOCopy.cellIRate.DataBindings.Add("Text", dsProductDetail, CStr(0))
-                xrTOCopy.cellIAmt.DataBindings.Add("Text", dsProductDetail, CStr(0))
+                xrTOCopy.cellIRate.DataBindings.Add("Text", dsProductDetail, "0")
+                xrTOCopy.cellIAmt.DataBindings.Add("Text", dsProductDetail, "0")
 
                 xrTOCopy.cellTotSGST.Text = Format(SGSTAmt, Precision)
                 xrTOCopy.cellTotCGST.Text = Format(CGSTAmt, Precision)
@@ -466,9 +464,7 @@ Public Class MelvoTor : Implements ITOPrint
             ''adjust the point displayed in the print out.
             For rowIndex As Integer = 0 To dttaxtrans.Rows.Count - 1
                 Dim adr As DataRow = dttaxtrans.Rows(rowIndex)
-                ' i is one-based, so i = 1 is the first breakup row.
-                Dim i As Integer = rowIndex + 1
-                If i = 1 Then
+                If rowIndex = 0 Then
                     If adr("Description") <> "" Then
                         xrTOCopy.cellDesc.Text = CStr(adr("Description"))
                     Else
@@ -592,7 +588,7 @@ Public Class MelvoTor : Implements ITOPrint
                 xrTOCopy.BrandORsetupName.Text = ControlChars.NewLine & ClientName & ControlChars.NewLine & PrintType & ControlChars.NewLine
             End If
 
-            '[15] : Cell - Print TransactionType and Tran No & Print -Type
+            'Cell - Print TransactionType and Tran No & Print -Type
             xrTOCopy.cellHead.Text = ControlChars.NewLine & ClientName & ControlChars.NewLine & PrintType & ControlChars.NewLine
 
             xrTOCopy.lblSign.Text = "Signature & Seal"
